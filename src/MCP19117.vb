@@ -147,6 +147,7 @@ Public Class MCP19117
                 _textBox.SelectAll()
                 _textBox.SelectionColor = pColor
                 RichTextBox_Display.SelectedRtf = _textBox.SelectedRtf
+                _textBox.Dispose()
                 RichTextBox_Display.SelectionStart = RichTextBox_Display.Text.Length
                 RichTextBox_Display.ScrollToCaret()
             End SyncLock
@@ -272,11 +273,14 @@ Public Class MCP19117
                 End If
 
                 If Controller_Present Then
+                    ' The presence read above filled Data(0) with the register's value.
+                    Data(0) = &H0
                     PICkitS.I2CM.Write(Slave_Addr, SFR_PE1, 1, Data, Return_Str)
                     ' RadioButton_ON shares a group with OFF and is unchecked by now, so the
                     ' rebuilt block carries bit 5 clear.
-                    Update_Controller()
-                    UpdateTextBox("All Drivers Turned Off" + vbCrLf, System.Drawing.Color.Blue)
+                    If Update_Controller() Then
+                        UpdateTextBox("All Drivers Turned Off" + vbCrLf, System.Drawing.Color.Blue)
+                    End If
                     RadioButton_ON.Enabled = True
 
                 Else
@@ -294,7 +298,7 @@ Public Class MCP19117
 
     End Sub
 
-    Private Sub Update_Controller()
+    Private Function Update_Controller() As Boolean
         Cursor.Current = Cursors.WaitCursor
 
         ' Data(0) is a bit field built by the additions below: bit 0 input OVLO, bit 1 input UVLO,
@@ -351,7 +355,7 @@ Public Class MCP19117
                            "ERROR TYPE: 'VREFCON' VALUE EXCEED '0xFF' ",
                             MsgBoxStyle.Exclamation,
                             "Warning")
-            Exit Sub
+            Exit Function
 
 
         End If
@@ -615,6 +619,7 @@ Public Class MCP19117
         If PICkitS.I2CM.Write(Slave_Addr, Control_Table, 23,
                    Data, Return_Str) Then
             UpdateTextBox("MCP19117 Evaluation Board Update Successful" + vbCrLf, System.Drawing.Color.Black)
+            Update_Controller = True
         Else
             UpdateTextBox("Error Updating MCP19117 Evaluation Board" + vbCrLf, System.Drawing.Color.Red)
             PICkitS.Device.Reset_Control_Block()
@@ -626,7 +631,7 @@ Public Class MCP19117
         RadioButton_FF.Enabled = False
         Cursor.Current = Cursors.Default
 
-    End Sub
+    End Function
 
 
     Private Sub UpdateController_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateController.Click

@@ -65,15 +65,10 @@ Public Class FormTests
             Assert.Equal(Of Byte)(&HAA, Board_Bytes(184, &H20, 1)(0))
             form.UpdateController.PerformClick()
             Assert.Equal(Of Byte)(&H3F, Board_Bytes(184, &H20, 1)(0))
-            Dim output As New IO.StringWriter
-            Dim console_out As IO.TextWriter = Console.Out
-            Console.SetOut(output)
-            Try
-                form.Button1.PerformClick()
-            Finally
-                Console.SetOut(console_out)
-            End Try
-            Assert.Contains("I2C Write 0xBA register 0x07", output.ToString())
+            Dim script As String = ""
+            PICkitS.I2CM.Write(186, &H7, 1, New Byte() {&H20}, script)
+            form.Button1.PerformClick()
+            Assert.Equal(Of Byte)(0, Board_Bytes(186, &H7, 1)(0))
             Assert.Equal(Of Byte)(&H17, Board_Bytes(184, &H20, 1)(0))
             Assert.EndsWith("All Drivers Turned Off", form.RichTextBox_Display.Text.TrimEnd())
             Assert.False(form.NumericUpDown_Current.Enabled)
@@ -191,7 +186,6 @@ Public Class FormTests
                                             If box IsNot form Then
                                                 warning = box.Text
                                                 box.Close()
-                                                closer.Stop()
                                                 Exit For
                                             End If
                                         Next
@@ -199,6 +193,8 @@ Public Class FormTests
             closer.Start()
             Dim log As String = form.RichTextBox_Display.Text
             form.UpdateController.PerformClick()
+            ' Turning off with the same settings stops at the same warning, so it claims nothing.
+            form.Button1.PerformClick()
             closer.Dispose()
             Assert.Equal("Warning", warning)
             Assert.Equal(log, form.RichTextBox_Display.Text)

@@ -52,7 +52,7 @@ Public Class MCP19117
     Dim TP As String = "QRS (Output of Desat Comparator)"
     Dim i As Integer
    
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MCP19117_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Put the current state of the UI in the dialog
 
@@ -184,7 +184,7 @@ Public Class MCP19117
         End If
        
     End Sub
-    Private Sub RadioButton_OFF_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_OFF.CheckedChanged
+    Private Sub RadioButton_OFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_OFF.CheckedChanged
         ' This handler runs on both transitions. OFF unchecked means ON was chosen, and that only
         ' unlocks the controls. Nothing is written until Update is pressed.
         If RadioButton_OFF.Checked = False Then
@@ -677,7 +677,7 @@ Public Class MCP19117
     End Sub
 
 
-    Private Sub Button_Write_HBLB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Write.Click
+    Private Sub Button_Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Write.Click
                                       
         If RadioButton_BANK0_Controller.Checked = True Then            
                 Slave_Addr = Controller_Addr01
@@ -703,7 +703,7 @@ Public Class MCP19117
 
     End Sub
 
-    Private Sub Button_READ_HBLB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_READ.Click
+    Private Sub Button_READ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_READ.Click
 
         If RadioButton_BANK0_Controller.Checked = True Then
             Slave_Addr = Controller_Addr01

@@ -37,7 +37,6 @@ Public Class MCP19117
     Public AUX2_state As Boolean
     Public PDRVDT As Byte = 0
     Public SDRVDT As Byte = 0
-    Public uEnd
     'Mask to hold the slave addresses
     Dim Slave_Mask As Byte = &H0
     Dim Current_Desired As Byte = 200
@@ -56,13 +55,13 @@ Public Class MCP19117
 
         'Put the current state of the UI in the dialog
 
-        NumericUpDown_Current.Value = CInt(Current_Desired)
+        NumericUpDown_Current.Value = Current_Desired
         NumericUpDown_Resistor.Value = CDec(Sense_Resistor_Default)
-        NumericUpDown_FREQ.Value = CInt(SW_FREQ)
-        NumericUpDown_DUTY.Value = CInt(MAX_DUTY)
-        NumericUpDown_INOV.Value = CInt(VINOV)
-        NumericUpDown_INUV.Value = CInt(VINUV)
-        NumericUpDown_OV.Value = CInt(OV)
+        NumericUpDown_FREQ.Value = SW_FREQ
+        NumericUpDown_DUTY.Value = MAX_DUTY
+        NumericUpDown_INOV.Value = VINOV
+        NumericUpDown_INUV.Value = VINUV
+        NumericUpDown_OV.Value = OV
 
         RadioButton_FF.Checked = True
         ComboBox_TESTPIN.Text = TP
@@ -315,20 +314,19 @@ Public Class MCP19117
         End If
 
         If (RadioButton_FF.Checked = True) Then
-            Data(0) = Data(0) _
-                    + 4
+            Data(0) = Data(0) + 4
             ' Period byte is 8000 divided by the kHz setting, minus one. 150 kHz gives 53.33 - 1,
             ' stored as 52. The 50 to 1000 kHz range keeps it between 159 and 7.
             Data(1) = ((8000 / NumericUpDown_FREQ.Value) - 1)
             ' Duty byte is a fraction of the period count Data(1) + 1. 85 % at 150 kHz gives 0.85
             ' × 53 = 45.05, stored as 45. The spinner's 0 to 100 range keeps it at most 160.
-            Data(2) = CByte(((NumericUpDown_DUTY.Value / 100) * (Data(1) + 1)))
+            Data(2) = CByte((NumericUpDown_DUTY.Value / 100) * (Data(1) + 1))
         Else
             ' Quasi-resonant mode always sends 0x9F (159), whatever the frequency box shows. That
             ' is the same count the fixed-frequency formula gives at 50 kHz. 85 % duty then gives
             ' 0.85 × 160 = 136.
             Data(1) = &H9F
-            Data(2) = CByte(((NumericUpDown_DUTY.Value / 100) * (Data(1) + 1)))
+            Data(2) = CByte((NumericUpDown_DUTY.Value / 100) * (Data(1) + 1))
 
         End If
 
@@ -349,8 +347,8 @@ Public Class MCP19117
         ' With the labelled units, milliohms times milliamps is microvolts, so 123000 is 123 mV,
         ' which maps to 255 below. A larger product would not fit in a byte, so the update stops
         ' here and nothing is written.
-        If (((NumericUpDown_Resistor.Value * NumericUpDown_Current.Value) > 123000)) Then
-            uEnd = MsgBox("Maximum Current Regulation Limits Exceeded!" + vbCrLf +
+        If NumericUpDown_Resistor.Value * NumericUpDown_Current.Value > 123000 Then
+            MsgBox("Maximum Current Regulation Limits Exceeded!" + vbCrLf +
                           " Please Check 'Current Sense Resistor' and 'Output Current' settings" + vbCrLf + vbCrLf +
                            "ERROR TYPE: 'VREFCON' VALUE EXCEED '0xFF' ",
                             MsgBoxStyle.Exclamation,
@@ -362,7 +360,7 @@ Public Class MCP19117
 
         ' 200 mΩ × 200 mA = 40000, and 40000 × 255 / 123000 = 82.9, stored as 83. The limit above
         ' maps to exactly 255.
-        Data(3) = CByte(((NumericUpDown_Resistor.Value * NumericUpDown_Current.Value * 255) / 123000))
+        Data(3) = CByte(NumericUpDown_Resistor.Value * NumericUpDown_Current.Value * 255 / 123000)
 
         If (PDRV_DEADTIME_SETPOINTS.Text = " 16 ns delay") Then
             PDRVDT = 0
@@ -716,7 +714,7 @@ Public Class MCP19117
         If PICkitS.I2CM.Read(Slave_Addr, SFR, 1,
                      Data, Return_Str) Then
             ' Only Data(0) is read back. Its 0 to 255 range fits the data spinner.
-            NumericUpDown_DATA.Value = CInt(Data(0))
+            NumericUpDown_DATA.Value = Data(0)
 
             UpdateTextBox("MCP19117 Register Read Successful" + vbCrLf, System.Drawing.Color.Black)
         Else
